@@ -59,9 +59,9 @@ Public Class formAdminSet
 
         ' Colours are read back as the signed ARGB integers that ToArgb writes below. Negative
         ' values are normal when alpha is high.
-        btnSample01.ForeColor = Color.FromArgb(GetPrivateProfileInt("Color", "1stFore", 0, userIni))
-        btnSample02.ForeColor = Color.FromArgb(GetPrivateProfileInt("Color", "2ndFore", 0, userIni))
-        btnSampleMenu.ForeColor = Color.FromArgb(GetPrivateProfileInt("Color", "menuFore", 0, userIni))
+        btnSample01.ForeColor = Color.FromArgb(GetPrivateProfileInt("Color", "1stFore", -16777216, userIni))
+        btnSample02.ForeColor = Color.FromArgb(GetPrivateProfileInt("Color", "2ndFore", -16777216, userIni))
+        btnSampleMenu.ForeColor = Color.FromArgb(GetPrivateProfileInt("Color", "menuFore", -16777216, userIni))
 
         btnSample01.BackColor = Color.FromArgb(GetPrivateProfileInt("Color", "1stBack", 1, userIni))
         btnSample02.BackColor = Color.FromArgb(GetPrivateProfileInt("Color", "2ndBack", -7478, userIni))

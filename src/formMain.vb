@@ -43,8 +43,8 @@ Public Class formMain
         If Not System.IO.Directory.Exists(dirUser) Then System.IO.Directory.CreateDirectory(dirUser)
         If Not System.IO.Directory.Exists(IO.Path.Combine(apppath, "memo")) Then System.IO.Directory.CreateDirectory(IO.Path.Combine(apppath, "memo"))
         ' These create empty ini files so that later reads and writes find a file.
-        If Not System.IO.File.Exists(IO.Path.Combine(apppath, "digimoji.ini")) Then System.IO.File.Create(IO.Path.Combine(apppath, "digimoji.ini"))
-        If Not System.IO.File.Exists(IO.Path.Combine(dirUser, "default.ini")) Then System.IO.File.Create(IO.Path.Combine(dirUser, "default.ini"))
+        If Not System.IO.File.Exists(IO.Path.Combine(apppath, "digimoji.ini")) Then System.IO.File.Create(IO.Path.Combine(apppath, "digimoji.ini")).Close()
+        If Not System.IO.File.Exists(IO.Path.Combine(dirUser, "default.ini")) Then System.IO.File.Create(IO.Path.Combine(dirUser, "default.ini")).Close()
         pushSound()
 
     End Sub
@@ -95,6 +95,12 @@ Public Class formMain
     'ボタンデータを編集
     Private Sub menuFileEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuFileEdit.Click
         formText.ShowDialog()
+    End Sub
+
+    '最前面に固定
+    Private Sub menuformTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuformTop.Click
+        Me.TopMost = Not Me.TopMost
+        menuformTop.Checked = Me.TopMost
     End Sub
 
     Private Sub menuSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSetting.Click

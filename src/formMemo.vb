@@ -60,6 +60,15 @@ Public Class formMemo
         End Try
     End Sub
 
+    Private Sub TimerMemo_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerMemo.Tick
+        Call moveFocus("formMemo")
+        If nowFocusBtn >= 4 Then
+            nowFocusBtn = 0
+        Else
+            nowFocusBtn += 1
+        End If
+    End Sub
+
     Private Sub thisFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) _
         Handles MyBase.FormClosing
         timerOnOff()

@@ -28,7 +28,7 @@ Public Class formText
         readCSV(IO.Path.Combine(publicDim.dirData, filename.ToString))
     End Sub
 
-    Private Sub toolbtnNew_Click(sender As Object, e As EventArgs) Handles toolbtnNew.Click
+    Private Sub toolbtnNew_Click(sender As Object, e As EventArgs) Handles toolbtnNew.Click, menuNew.Click
         ' An empty name only clears the array and skips setTextToBox, so the boxes are blanked by
         ' hand below.
         readCSV("")
@@ -43,7 +43,7 @@ Public Class formText
     End Sub
 
     ' ファイル選択ダイアログの表示
-    Private Sub openText_Click(sender As Object, e As EventArgs) Handles toolbtnOpen.Click
+    Private Sub openText_Click(sender As Object, e As EventArgs) Handles toolbtnOpen.Click, menuOpen.Click
         With formMain.openDialog
             .Title = "ボタンデータを開く"
             .InitialDirectory = publicDim.dirData

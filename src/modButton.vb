@@ -57,8 +57,8 @@ Module ModButton
         For Each c As Control In formMenu.tableMenu.Controls
             If TypeOf c Is Button Then
                 c.Font = New Font("MS UI Gothic", textSize, FontStyle.Bold)
-                c.ForeColor = Color.FromArgb(GetPrivateProfileInt("Base", "menuFore", 0, userIni))
-                c.BackColor = Color.FromArgb(GetPrivateProfileInt("Base", "menuBack", -67148, userIni))
+                c.ForeColor = Color.FromArgb(GetPrivateProfileInt("Color", "menuFore", -16777216, userIni))
+                c.BackColor = Color.FromArgb(GetPrivateProfileInt("Color", "menuBack", -67148, userIni))
             End If
         Next
         With formMenu.btnClose

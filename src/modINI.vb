@@ -3,34 +3,6 @@ Imports System.Text
 
 Module modINI
     ''' <summary>
-    ''' Auto marshals strings as Unicode on NT. WritePrivateProfileString below has no Auto, so its
-    ''' strings go as ANSI.
-    ''' </summary>
-    Declare Auto Function GetPrivateProfileString Lib "KERNEL32.DLL" ( _
-                                                    ByVal lpAppName As String, _
-                                                    ByVal lpKeyName As String, _
-                                                    ByVal lpDefault As String, _
-                                                    ByVal lpReturnedString As StringBuilder, _
-                                                    ByVal nSize As Integer, _
-                                                    ByVal lpFileName As String) As Integer
-
-    Declare Function WritePrivateProfileString Lib "KERNEL32.DLL" ( _
-                                                    ByVal lpAppName As String, _
-                                                    ByVal lpKeyName As String, _
-                                                    ByVal lpString As String, _
-                                                    ByVal lpFileName As String) As Integer
-
-    ''' <summary>
-    ''' Returns nDefault when the file, section or key is missing.
-    ''' </summary>
-    Declare Auto Function GetPrivateProfileInt Lib "KERNEL32.DLL" ( _
-                                                    ByVal lpAppName As String, _
-                                                    ByVal lpKeyName As String, _
-                                                    ByVal nDefault As Integer, _
-                                                    ByVal lpFileName As String) As Integer
-
-
-    ''' <summary>
     ''' Reads lastFile from digimoji.ini in the application folder. If the path it names does not
     ''' exist, user\default.ini is loaded instead.
     ''' </summary>
@@ -59,6 +31,9 @@ Module modINI
             Try
                 Dim temp_str As New StringBuilder()
                 temp_str.Capacity = 256
+
+                ' The colours come first, because loading the board paints the buttons with them.
+                Call readColor()
 
                 ' Path.Combine returns the second part unchanged when it is an absolute path, so
                 ' the full-path default survives the combine below.
@@ -102,8 +77,6 @@ Module modINI
                 rcd = GetPrivateProfileString("Base", "MenuText", "どうする？", temp_str, temp_str.Capacity, userIni)
                 .btnMenu.Text = temp_str.ToString()
 
-                Call readColor()
-
                 ' When the executable is missing, volume, speed and voice keep their earlier
                 ' values.
                 If IO.File.Exists(pathSoftalk) = True Then
@@ -125,8 +98,8 @@ Module modINI
     End Sub
 
     Public Sub readColor()
-        stFore = GetPrivateProfileInt("Color", "1stFore", 0, userIni)
-        ndFore = GetPrivateProfileInt("Color", "2ndFore", 0, userIni)
+        stFore = GetPrivateProfileInt("Color", "1stFore", -16777216, userIni)
+        ndFore = GetPrivateProfileInt("Color", "2ndFore", -16777216, userIni)
         stBack = GetPrivateProfileInt("Color", "1stBack", 1, userIni)
         ndBack = GetPrivateProfileInt("Color", "2ndBack", -7478, userIni)
     End Sub

@@ -18,10 +18,9 @@ Module modTimer
                             .txbMain.Focus()
                         Case 2  '先頭のボタンにフォーカス
                             With formMain
-                                ' The back-button test compares against the exact text, including
-                                ' its trailing space. When the back button is skipped, nowFocusBtn
-                                ' is bumped so it keeps mapping to Button01.
-                                If .btnBack.Enabled = False Or .btnBack.Text <> "戻る " Then  '第二階層のとき
+                                ' The back button is skipped while disabled or locked. Then
+                                ' nowFocusBtn is bumped so it keeps mapping to Button01.
+                                If .btnBack.Enabled = False Or .btnBack.Text <> "戻る" Then  '第二階層のとき
                                     nowFocusBtn += 1
                                     .Button01.Focus()
                                 Else
@@ -74,7 +73,7 @@ Module modTimer
                         Case 0
                             .btnTo5Up.Focus()
                         Case 1
-                            .btnTo5Up.Focus()
+                            .btnToUp.Focus()
                         Case 2
                             .btnToDown.Focus()
                         Case 3
@@ -90,13 +89,13 @@ Module modTimer
 
     ''' <summary>
     ''' The interval is in milliseconds. 60, which is the default and also what zero or negative
-    ''' values become, turns timerMain off. The menu and memo timers only get the interval here;
+    ''' values and the settings screen's 60 seconds (60000) become, turns timerMain off. The menu and memo timers only get the interval here;
     ''' their enabled state is left alone.
     ''' </summary>
     Public Sub timerOnOff()
         Dim timer As Integer = GetPrivateProfileInt("Base", "timerInteval", 60, userIni)
 
-        If timer <= 0 Then
+        If timer <= 0 Or timer = 60000 Then
             timer = 60
         End If
 

@@ -7,7 +7,7 @@ Module publicDim
     Public dirData As String = IO.Path.Combine(apppath, "data")
     Public dirUser As String = IO.Path.Combine(apppath, "user")
 
-    Public pathSoftalk As String = IO.Path.Combine(apppath, "softalk\SofTalk.exe")
+    Public pathSoftalk As String = IO.Path.Combine(apppath, "softalk", "SofTalk.exe")
     Public userIni As String
     Public textSize As Integer
     Public lastText As String
