@@ -22,6 +22,13 @@ Friend Module Board
     ''' userText is given, and shows a new formMain, whose Load reads the files as at a start.
     ''' </summary>
     Sub StartProgram(Optional ByVal userText As String = Nothing)
+        ' A failed test may leave modal screens open: close them, the topmost first.
+        Do
+            Dim screen As Form = Run(Function() Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible))
+            If screen Is Nothing Then Exit Do
+            Run(Sub() screen.Close())
+            WaitFor(Function() Not screen.Visible)
+        Loop
         Run(Sub()
                 If Forms.formMain.Visible Then Forms.formMain.Close() Else Forms.formMain.Dispose()
                 For Each name As String In {"digimoji.ini", "memo.txt", Path.Combine("softalk", "softalk.log")}

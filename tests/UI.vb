@@ -47,7 +47,7 @@ Friend Module UI
     Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10)
         Dim limit As Date = Now.AddSeconds(seconds)
         Do Until Run(condition)
-            If Now > limit Then Throw New TimeoutException("condition not met")
+            If Now > limit Then Throw New TimeoutException("condition not met: " & condition.Method.Name)
             Threading.Thread.Sleep(50)
         Loop
     End Sub
