@@ -27,7 +27,7 @@ Friend Module Board
             Dim screen As Form = Run(Function() Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible))
             If screen Is Nothing Then Exit Do
             Run(Sub() screen.Close())
-            WaitFor(Function() Not screen.Visible)
+            WaitFor(Function() Not screen.Visible AndAlso Not screen.Modal)
         Loop
         Run(Sub()
                 If Forms.formMain.Visible Then Forms.formMain.Close() Else Forms.formMain.Dispose()
@@ -50,7 +50,7 @@ Friend Module Board
 
     ''' <summary>Opens the menu screen from どうする？; it stays open until closed.</summary>
     Sub OpenMenu()
-        Post(Sub() Forms.formMain.btnMenu.PerformClick())
+        Press(Function() Forms.formMain.btnMenu)
         WaitFor(Function() Forms.formMenu.Visible)
     End Sub
 
@@ -58,7 +58,7 @@ Friend Module Board
     Sub CloseWith(ByVal button As Func(Of Button))
         Dim screen As Form = Run(Function() button().FindForm())
         Run(Sub() button().PerformClick())
-        WaitFor(Function() Not screen.Visible)
+        WaitFor(Function() Not screen.Visible AndAlso Not screen.Modal)
     End Sub
 
     ''' <summary>Waits for the stand-in SofTalk to log a line that contains text.</summary>

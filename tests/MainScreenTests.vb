@@ -80,6 +80,7 @@ Public Class MainScreenTests
         WaitForSoftalk("close" & vbLf)
         Assert.Contains("lastFile=" & userFile, File.ReadAllText(Path.Combine(apppath, "digimoji.ini")))
         Assert.Contains("SplittreDistance=20", File.ReadAllText(userFile))
+        Assert.Contains("FontSize=20", File.ReadAllText(userFile))
         Run(Sub() Forms.formMain.Show())
         Run(Sub()
                 Assert.Equal(userFile, userIni)

@@ -37,7 +37,7 @@ Public Class MenuTests
         Directory.CreateDirectory(Path.Combine(apppath, "memo"))
         File.WriteAllLines(Path.Combine(apppath, "memo", "default.csv"), Enumerable.Range(1, 8).Select(Function(i) "文" & i & " ,2026/12/16"))
         OpenMenu()
-        Post(Sub() Forms.formMenu.btnOpenMemo.PerformClick())
+        Press(Function() Forms.formMenu.btnOpenMemo)
         WaitFor(Function() Forms.formMemo.Visible)
         Run(Sub()
                 With Forms.formMemo
@@ -67,7 +67,7 @@ Public Class MenuTests
         StartProgram()
         OpenMenu()
         For Each size As KeyValuePair(Of String, Integer) In New Dictionary(Of String, Integer) From {{"btnLarge", 36}, {"btnMiddle", 24}, {"btnSmall", 12}}
-            Post(Sub() Forms.formMenu.btnFontSize.PerformClick())
+            Press(Function() Forms.formMenu.btnFontSize)
             WaitFor(Function() Forms.formTextSize_User.Visible)
             CloseWith(Function() CType(Forms.formTextSize_User.Controls.Find(size.Key, True)(0), Button))
             Run(Sub()
@@ -116,7 +116,7 @@ Public Class MenuTests
         Assert.True(Run(Function() Forms.formMenu.timerMenu.Enabled))
         Assert.Equal({"btnBackSpace", "btnAllDel", "btnClose", "btnUndo", "btnMemo", "btnOpenMemo", "btnFontSize", "btnBackSpace"},
                      tick(Function() Forms.formMenu, Function() Forms.formMenu.timerMenu, 8))
-        Post(Sub() Forms.formMenu.btnOpenMemo.PerformClick())
+        Press(Function() Forms.formMenu.btnOpenMemo)
         WaitFor(Function() Forms.formMemo.Visible)
         Assert.False(Run(Function() Forms.formMenu.timerMenu.Enabled))
         ' formMemo's scan goes on from where the menu's stood.
@@ -126,9 +126,11 @@ Public Class MenuTests
         CloseWith(Function() Forms.formMemo.btnClose)
         Run(Sub()
                 Assert.True(Forms.formMenu.timerMenu.Enabled)
+                Assert.False(Forms.formMemo.TimerMemo.Enabled)
                 Assert.False(Forms.formMain.timerMain.Enabled)
             End Sub)
         CloseWith(Function() Forms.formMenu.btnClose)
+        Assert.False(Run(Function() Forms.formMenu.timerMenu.Enabled))
         Assert.True(Run(Function() Forms.formMain.timerMain.Enabled))
 
         For Each off As String In {"60", "60000"}

@@ -44,15 +44,13 @@ Public Class SettingsTests
         Assert.Equal(written, File.ReadAllText(userIni))
         Assert.True(Run(Function() Forms.formAdminSet.Visible))
 
-        Post(Sub() Forms.formAdminSet.Button1.PerformClick())
+        Press(Function() Forms.formAdminSet.Button1)
         WaitFor(Function() Forms.formTextSize_Admin.Visible)
         CloseWith(Function() Forms.formTextSize_Admin.btn30)
         Assert.Equal(30D, Run(Function() Forms.formAdminSet.numFontSize.Value))
 
-        Post(Sub()
-                 Forms.formAdminSet.tabMe.SelectedTab = Forms.formAdminSet.tabColor
-                 Forms.formAdminSet.btnBColor02.PerformClick()
-             End Sub)
+        Run(Sub() Forms.formAdminSet.tabMe.SelectedTab = Forms.formAdminSet.tabColor)
+        Press(Function() Forms.formAdminSet.btnBColor02)
         WaitFor(Function() Window("Color") IsNot Nothing)
         Run(Sub()
                 Forms.formMain.colorDialog.Color = Color.Red

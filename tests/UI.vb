@@ -13,6 +13,7 @@ Friend Module UI
         dirData = Path.Combine(apppath, "data")
         dirUser = Path.Combine(apppath, "user")
         pathSoftalk = Path.Combine(apppath, "softalk", "SofTalk.exe")
+        Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Path.Combine(apppath, "alsa-null.conf"))
         Dim ready As New Threading.ManualResetEvent(False)
         Dim thread As New Threading.Thread(Sub()
                                                host = New Control()
@@ -40,14 +41,29 @@ Friend Module UI
     ''' <summary>Starts action on the UI thread without waiting, for code that opens a modal window.</summary>
     Sub Post(ByVal action As Action)
         start()
-        host.BeginInvoke(action)
+        host.BeginInvoke(Sub()
+                             Try
+                                 action()
+                             Catch ex As Exception
+                                 Console.WriteLine("POSTED ACTION FAILED: " & ex.ToString())
+                             End Try
+                         End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Presses a button that opens a modal screen, once it can be pressed: its screen is enabled
+    ''' again only after a modal screen over it has closed.
+    ''' </summary>
+    Sub Press(ByVal button As Func(Of Button))
+        WaitFor(Function() button().CanSelect)
+        Post(Sub() button().PerformClick())
     End Sub
 
     ''' <summary>Waits until condition, checked on the UI thread, holds.</summary>
     Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10)
         Dim limit As Date = Now.AddSeconds(seconds)
         Do Until Run(condition)
-            If Now > limit Then Throw New TimeoutException("condition not met: " & condition.Method.Name)
+            If Now > limit Then Throw New TimeoutException("condition not met: " & condition.Method.Name & " windows: " & Run(Function() String.Join(", ", Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).Select(Function(f) f.Text))))
             Threading.Thread.Sleep(50)
         Loop
     End Sub
