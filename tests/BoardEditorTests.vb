@@ -41,6 +41,11 @@ Public Class BoardEditorTests
             End Sub)
         Assert.StartsWith("おねがい,ちょっと,", File.ReadAllLines(edited)(4))
 
+        Post(Sub() Forms.formText.menuOpen.PerformClick())
+        ChooseFile("ボタンデータを開く", Path.Combine(dirData, "default.csv"))
+        WaitFor(Function() Forms.formText.txb06.Text = "")
+        Assert.Equal("あいさつ", Run(Function() Forms.formText.txb01.Text))
+
         Run(Sub()
                 With Forms.formText
                     .menuNew.PerformClick()
