@@ -89,8 +89,8 @@ Module modTimer
 
     ''' <summary>
     ''' The interval is in milliseconds. 60, which is the default and also what zero or negative
-    ''' values and the settings screen's 60 seconds (60000) become, turns timerMain off. The menu and memo timers only get the interval here;
-    ''' their enabled state is left alone.
+    ''' values and the settings screen's 60 seconds (60000) become, turns timerMain off. The menu and
+    ''' memo timers only get the interval here; their enabled state is left alone.
     ''' </summary>
     Public Sub timerOnOff()
         Dim timer As Integer = GetPrivateProfileInt("Base", "timerInteval", 60, userIni)
