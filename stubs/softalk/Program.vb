@@ -19,6 +19,17 @@ Module Program
             line = "unknown " & command
         End If
         Dim logFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "softalk.log")
-        File.AppendAllText(logFile, line & Environment.NewLine, New UTF8Encoding(False))
+        ' Two calls at once (a stop while speaking) would write over each other's line: a lock file,
+        ' made only when it does not exist yet, lets one write at a time.
+        For attempt As Integer = 1 To 100
+            Try
+                Using New FileStream(logFile & ".lock", FileMode.CreateNew, FileAccess.Write, FileShare.None, 1, FileOptions.DeleteOnClose)
+                    File.AppendAllText(logFile, line & Environment.NewLine, New UTF8Encoding(False))
+                End Using
+                Exit For
+            Catch ex As IOException
+                Threading.Thread.Sleep(50)
+            End Try
+        Next
     End Sub
 End Module
