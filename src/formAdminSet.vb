@@ -246,7 +246,7 @@ Public Class formAdminSet
             ' Seconds are converted to milliseconds, so 5 is written as 5000.
             ret = WritePrivateProfileString("Base", "timerInteval", CInt(nudInterval.Value * 1000).ToString, userIni)
 
-            If nudInterval.Value <> 0 Then
+            If nudInterval.Value <> 60 Then
                 checkAutoReload.Checked = True
             End If
             ret = WritePrivateProfileString("Base", "autoReload", checkAutoReload.Checked.ToString, userIni)

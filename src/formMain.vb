@@ -187,7 +187,7 @@ Public Class formMain
     ''' <summary>
     ''' Loads exactly 20 rows of 21 columns into btnText(1..20, 0..20). Column 0 of row r labels
     ''' button r on the topic screen. Columns 1..20 are the phrases for buttons 1..20 after topic r
-    ''' is chosen. Extra lines and extra columns are dropped. Any exception is swallowed, and then
+    ''' is chosen. Extra lines and extra columns are dropped. Any exception is reported, and then
     ''' the buttons are not redrawn.
     ''' </summary>
     Public Sub readCSV(ByVal filename As String)
@@ -246,7 +246,10 @@ Public Class formMain
             Call writeIni_CSVName(IO.Path.GetFileName(filename))
 
         Catch ex As Exception
-
+            MessageBox.Show("ボタンデータを読み込めませんでした。", _
+                            "ボタンデータ読み込みエラー", _
+                            MessageBoxButtons.OK, _
+                            MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -458,7 +461,7 @@ Public Class formMain
         ' RunWorkerAsync throws while the worker is busy, so the box stays disabled until
         ' RunWorkerCompleted.
         txbMain.Enabled = False
-        backSoftalk.RunWorkerAsync()
+        backSoftalk.RunWorkerAsync(txbMain.Text)
     End Sub
 
     ''' <summary>
@@ -469,21 +472,24 @@ Public Class formMain
             My.Computer.Audio.Play(IO.Path.Combine(apppath, "push.wav"))
             ' The arguments are built as, for example, volume 50, speed 100, voice 0 and text
             ' "やあ", giving "/V:50/S:100/T:0/W:やあ".
-            Call CallSoftalk(IO.Path.Combine(apppath, "temp.txt"), "/V:" & volume & "/S:" & speed & "/T:" & voice & "/W:" & txbMain.Text)
+            Call CallSoftalk(IO.Path.Combine(apppath, "temp.txt"), "/V:" & volume & "/S:" & speed & "/T:" & voice & "/W:" & e.Argument)
 
             'メモ書き機能
-            If autoMemo = True Then Call writeText(IO.Path.Combine(apppath, "memo.txt"), Now & "―" & txbMain.Text & vbNewLine, True)
+            If autoMemo = True Then Call writeText(IO.Path.Combine(apppath, "memo.txt"), Now & "―" & e.Argument & vbNewLine, True)
 
             '自動クリア処理
             If autoDel = True Then
-                With txbMain
-                    ' tempText keeps the cleared sentence. lastText is cleared so the duplicate
-                    ' check does not block the next phrase.
-                    tempText = .Text
-                    '選択を解除する
-                    .Text = Nothing
-                    lastText = Nothing
-                End With
+                ' The box belongs to the UI thread, so it is cleared there.
+                Me.Invoke(Sub()
+                              With txbMain
+                                  ' tempText keeps the cleared sentence. lastText is cleared so the
+                                  ' duplicate check does not block the next phrase.
+                                  tempText = .Text
+                                  '選択を解除する
+                                  .Text = Nothing
+                                  lastText = Nothing
+                              End With
+                          End Sub)
             End If
         Catch ex As Exception
 

@@ -56,7 +56,10 @@ Public Class formMemo
                 .SelectedIndex = 0
             End With
         Catch ex As Exception
-
+            MessageBox.Show("メモを読み込めませんでした。", _
+                            "メモ読み込みエラー", _
+                            MessageBoxButtons.OK, _
+                            MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -121,6 +124,7 @@ Public Class formMemo
         Dim CUT As Integer
         Dim remData As String = lstMemo.SelectedItem.ToString
         CUT = lstMemo.SelectedItem.ToString.IndexOf(" ,")
+        If CUT < 0 Then CUT = remData.Length
         ' Only the text before the first " ," is spoken; the rest of the log line is not read.
         Dim tempstr As String = remData.Substring(0, CUT)
 

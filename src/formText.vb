@@ -180,6 +180,7 @@ Public Class formText
     Private Sub lstMenuText_Click(sender As Object, e As EventArgs) Handles lstMenuText.Click
         ' List index 0 is the top menu and index y is textTemp row y, as makeList builds it.
         Dim selIndex As Integer = CInt(lstMenuText.SelectedIndex.ToString)
+        If selIndex < 0 Then Exit Sub
         ' This must run before setTextToBox, because saveToDim writes to nowIndex and setTextToBox
         ' replaces it.
         saveToDim()
@@ -250,7 +251,6 @@ Public Class formText
         Else
             showOpenDialog()
         End If
-        saveToCSV()
     End Sub
 
     Private Sub showOpenDialog()
@@ -295,10 +295,14 @@ Public Class formText
             sw.Write(output)
             sw.Close()
         Catch ex As Exception
-
+            MessageBox.Show("保存時にエラーが発生しました。再度保存を実行してください", _
+                            "ボタンデータ保存エラー", _
+                            MessageBoxButtons.OK, _
+                            MessageBoxIcon.Error)
+            Exit Sub
         End Try
 
-        ' The main screen reloads here even if the write above failed.
+        ' The main screen reloads the saved board.
         formMain.readCSV(filePath)
     End Sub
 

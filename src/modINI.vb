@@ -86,8 +86,8 @@ Module modINI
                 .Text = "でじもじ " & String.Format("ver {0}", My.Application.Info.Version.ToString()) & _
                         "【ユーザ名:" & Path.GetFileName(userIni) & " / ボタン名:" & Path.GetFileName(tstr) & "】"
 
-                ' Only the file name is stored, not the full path.
-                rcd = WritePrivateProfileString("Base", "lastFile", Path.GetFileName(userIni), Path.Combine(apppath, "digimoji.ini"))
+                ' The full path is stored, so readIni finds a user file in any folder.
+                rcd = WritePrivateProfileString("Base", "lastFile", userIni, Path.Combine(apppath, "digimoji.ini"))
             Catch ex As Exception
                 MessageBox.Show("一部読み込めなかった設定があります。", _
                                 "起動エラー", _
@@ -131,6 +131,10 @@ Module modINI
                 End If
             End With
         Catch ex As Exception
+            MessageBox.Show("保存時にエラーが発生しました。再度保存を実行してください", _
+                            "ユーザデータ保存エラー", _
+                            MessageBoxButtons.OK, _
+                            MessageBoxIcon.Error)
             '再読込しない
         End Try
     End Sub

@@ -19,6 +19,8 @@ Public Class BoardEditorTests
                     Assert.Equal("あいさつ", .txb01.Text)
                     choose(5)
                     Assert.Equal("トイレに\eいきたい", .txb01.Text)
+                    ' A click below the list's lines selects nothing and keeps row 5 in the boxes.
+                    choose(-1)
                     .txb06.Text = "みずをください"
                     choose(0)
                     .txb06.Text = "あそび"
@@ -41,6 +43,14 @@ Public Class BoardEditorTests
             End Sub)
         Assert.StartsWith("おねがい,ちょっと,", File.ReadAllLines(edited)(4))
 
+        ' A board file that cannot be written is reported, and the main screen keeps its board.
+        Using locked As New FileStream(edited, FileMode.Open, FileAccess.Read, FileShare.None)
+            Run(Sub() Forms.formText.txb01.Text = "だめ")
+            Post(Sub() Forms.formText.ToolStripButton1.PerformClick())
+            Answer("ボタンデータ保存エラー", DialogResult.OK)
+            WaitFor(Function() Window("ボタンデータ保存エラー") Is Nothing)
+        End Using
+
         Post(Sub() Forms.formText.menuOpen.PerformClick())
         ChooseFile("ボタンデータを開く", Path.Combine(dirData, "default.csv"))
         WaitFor(Function() Forms.formText.txb06.Text = "")
@@ -51,9 +61,18 @@ Public Class BoardEditorTests
                     .menuNew.PerformClick()
                     Assert.Equal("", .txb01.Text)
                     Assert.Equal("", .lstMenuText.Items(1))
-                    .Close()
                 End With
             End Sub)
+        ' Overwrite with no file yet asks for one; cancelled, nothing is saved or reloaded.
+        Post(Sub() Forms.formText.ToolStripButton1.PerformClick())
+        WaitFor(Function() Window("Save As") IsNot Nothing)
+        Run(Sub() Window("Save As").Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
+        WaitFor(Function() Window("Save As") Is Nothing)
+        Run(Sub() Forms.formText.Close())
         WaitFor(Function() Not Forms.formText.Visible)
+        Run(Sub()
+                Forms.formMain.Button05.PerformClick()
+                Assert.Equal("ちょっと", Forms.formMain.Button01.Text)
+            End Sub)
     End Sub
 End Class

@@ -30,10 +30,17 @@ Public Class SettingsTests
                 Assert.Equal(45, volume)
                 Assert.Equal(1, voice)
                 Assert.Equal(3000, Forms.formMain.timerMain.Interval)
+                Assert.True(autoReload)
+                ' With auto-scan off (60) the user's choice of auto-reload is kept.
+                Forms.formAdminSet.nudInterval.Value = 60
+                Forms.formAdminSet.checkAutoReload.Checked = False
+                Forms.formAdminSet.btnApply.PerformClick()
+                Assert.False(autoReload)
+                Assert.False(Forms.formMain.timerMain.Enabled)
             End Sub)
         Dim written As String = File.ReadAllText(userIni)
         Assert.Contains("MenuText=よんで", written)
-        Assert.Contains("autoReload=True", written)
+        Assert.Contains("autoReload=False", written)
 
         Post(Sub()
                  Forms.formAdminSet.nudInterval.Value = 0

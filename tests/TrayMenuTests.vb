@@ -15,6 +15,9 @@ Public Class TrayMenuTests
                     Assert.Equal(18, .txbMain.Font.Size)
                     Assert.Contains("ユーザ名:はなこ.ini / ボタン名:food.csv", .Text)
                 End With
+                ' A start that follows without a close reads the same user file.
+                readIni()
+                Assert.Equal(userFile, userIni)
             End Sub)
     End Sub
 
