@@ -53,8 +53,8 @@ Public Class formMain
 
 #Region "1-2.メニューボタンの処理"
     ' ==============================================================================    
-    'btnDel クリック時にメニュー画面を開く
-    Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMenu.Click
+    'btnMenu クリック時にメニュー画面を開く
+    Private Sub btnMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMenu.Click
 
         ' This stops any speech in progress before the menu opens.
         Call CallSoftalk("/stop", "")
@@ -79,7 +79,7 @@ Public Class formMain
 
     'ユーザファイルを開く
     Private Sub menuUserOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuUserOpen.Click
-        Call DiropenUserIni()
+        Call dirOpenUserIni()
     End Sub
 
     'ユーザファイル保存処理
@@ -88,7 +88,7 @@ Public Class formMain
     End Sub
 
     'ボタンデータを開く
-    Private Sub menuButtonInport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuButtonOpen.Click
+    Private Sub menuButtonOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuButtonOpen.Click
         Call Me.dirOpenCSV()
     End Sub
 
@@ -107,7 +107,7 @@ Public Class formMain
         formAdminSet.ShowDialog()
     End Sub
 
-    Private Sub DiropenUserIni()
+    Private Sub dirOpenUserIni()
         With Me.openDialog
             .Title = "ユーザーデータを開く"       'タイトル
             .InitialDirectory = dirUser           '初期表示するディレクトリ
@@ -126,7 +126,7 @@ Public Class formMain
     End Sub
 
     Public Sub dirOpenCSV()
-        Dim inportPath As String
+        Dim importPath As String
         With Me.openDialog
             .Title = "ボタンデータのインポート"       'タイトル
             .InitialDirectory = dirData           '初期表示するディレクトリ
@@ -137,7 +137,7 @@ Public Class formMain
             If .ShowDialog() = DialogResult.OK Then
 
                 'ファイル名を格納
-                inportPath = IO.Path.Combine(dirData, IO.Path.GetFileName(.FileName))
+                importPath = IO.Path.Combine(dirData, IO.Path.GetFileName(.FileName))
 
                 ' This is a plain string comparison, so a difference in case or a trailing
                 ' separator sends a file that is already in dirData through the copy branch.
@@ -149,26 +149,26 @@ Public Class formMain
                 Else
 
                     Try
-                        If File.Exists(inportPath) = True Then
+                        If File.Exists(importPath) = True Then
                             Select Case MessageBox.Show("同名のファイルが存在します。上書きしますか？", "インポート前の確認", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                                 Case Windows.Forms.DialogResult.Yes
                                     'すでに存在する場合は上書き許可
-                                    File.Copy(.FileName, inportPath, True)
+                                    File.Copy(.FileName, importPath, True)
                                 Case Windows.Forms.DialogResult.No
                                     '許可しなかったらエラー
-                                    File.Copy(.FileName, inportPath, False)
+                                    File.Copy(.FileName, importPath, False)
                                 Case Else
                                     '操作を中止する
                                     Exit Sub
                             End Select
                         Else
-                            File.Copy(.FileName, inportPath, True)
+                            File.Copy(.FileName, importPath, True)
                         End If
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
                     End Try
 
-                    Call readCSV(inportPath)
+                    Call readCSV(importPath)
                 End If
             Else
                 Exit Sub
@@ -533,7 +533,7 @@ Public Class formMain
     ''' The interval is 500 ms. moveFocus sees the value before it is incremented. nowFocusBtn runs
     ''' 0..22 and then wraps to 0, so one cycle is 23 ticks, or 11.5 s.
     ''' </summary>
-    Private Sub timerTab_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerMain.Tick
+    Private Sub timerMain_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerMain.Tick
 
         'フォーカス移動
         Call moveFocus("formMain")

@@ -82,7 +82,7 @@ Public Class formMemo
         Me.Close()
     End Sub
 
-    Private Sub btnToTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTo5Up.Click
+    Private Sub btnTo5Up_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTo5Up.Click
         lstMove(lstMemo.SelectedIndex - 5)
     End Sub
 
@@ -94,7 +94,7 @@ Public Class formMemo
         lstMove(lstMemo.SelectedIndex + 1)
     End Sub
 
-    Private Sub btnToBottom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTo5Down.Click
+    Private Sub btnTo5Down_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTo5Down.Click
         lstMove(lstMemo.SelectedIndex + 5)
     End Sub
     Private Sub lstMove(ByVal toMove As Integer)

@@ -242,18 +242,18 @@ Public Class formText
     End Sub
 
     Private Sub saveText_Click(sender As Object, e As EventArgs) Handles toolbtnSave.Click, menuSave.Click
-        showOpenDialog()
+        showSaveDialog()
     End Sub
 
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click, menuOverWrite.Click
         If filePath <> Nothing Then
             saveToCSV()
         Else
-            showOpenDialog()
+            showSaveDialog()
         End If
     End Sub
 
-    Private Sub showOpenDialog()
+    Private Sub showSaveDialog()
         With formMain.saveDialog
             .InitialDirectory = publicDim.dirData
             .FileName = ""
