@@ -30,7 +30,7 @@ Partial Class formAdminSet
         Me.btnApply = New System.Windows.Forms.Button
         Me.tabMe = New System.Windows.Forms.TabControl
         Me.tabBase = New System.Windows.Forms.TabPage
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.btnTextSizeSample = New System.Windows.Forms.Button
         Me.Label8 = New System.Windows.Forms.Label
         Me.Label5 = New System.Windows.Forms.Label
         Me.checkAutoDel = New System.Windows.Forms.CheckBox
@@ -46,7 +46,7 @@ Partial Class formAdminSet
         Me.btnSampleMenu = New System.Windows.Forms.Button
         Me.btnSample02 = New System.Windows.Forms.Button
         Me.btnSample01 = New System.Windows.Forms.Button
-        Me.btnBColorManu = New System.Windows.Forms.Button
+        Me.btnBColorMenu = New System.Windows.Forms.Button
         Me.btnFColorMenu = New System.Windows.Forms.Button
         Me.btnBColor02 = New System.Windows.Forms.Button
         Me.btnFColor02 = New System.Windows.Forms.Button
@@ -149,7 +149,7 @@ Partial Class formAdminSet
         '
         'tabBase
         '
-        Me.tabBase.Controls.Add(Me.Button1)
+        Me.tabBase.Controls.Add(Me.btnTextSizeSample)
         Me.tabBase.Controls.Add(Me.Label8)
         Me.tabBase.Controls.Add(Me.Label5)
         Me.tabBase.Controls.Add(Me.checkAutoDel)
@@ -169,14 +169,14 @@ Partial Class formAdminSet
         Me.tabBase.Text = "基本設定"
         Me.tabBase.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnTextSizeSample
         '
-        Me.Button1.Location = New System.Drawing.Point(174, 9)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(76, 27)
-        Me.Button1.TabIndex = 13
-        Me.Button1.Text = "サンプル"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnTextSizeSample.Location = New System.Drawing.Point(174, 9)
+        Me.btnTextSizeSample.Name = "btnTextSizeSample"
+        Me.btnTextSizeSample.Size = New System.Drawing.Size(76, 27)
+        Me.btnTextSizeSample.TabIndex = 13
+        Me.btnTextSizeSample.Text = "サンプル"
+        Me.btnTextSizeSample.UseVisualStyleBackColor = True
         '
         'Label8
         '
@@ -268,7 +268,7 @@ Partial Class formAdminSet
         '
         Me.tabColor.Controls.Add(Me.btnFColor01)
         Me.tabColor.Controls.Add(Me.groupSample)
-        Me.tabColor.Controls.Add(Me.btnBColorManu)
+        Me.tabColor.Controls.Add(Me.btnBColorMenu)
         Me.tabColor.Controls.Add(Me.btnFColorMenu)
         Me.tabColor.Controls.Add(Me.btnBColor02)
         Me.tabColor.Controls.Add(Me.btnFColor02)
@@ -350,14 +350,14 @@ Partial Class formAdminSet
         Me.btnSample01.Text = "一層目"
         Me.btnSample01.UseVisualStyleBackColor = True
         '
-        'btnBColorManu
+        'btnBColorMenu
         '
-        Me.btnBColorManu.Location = New System.Drawing.Point(314, 177)
-        Me.btnBColorManu.Name = "btnBColorManu"
-        Me.btnBColorManu.Size = New System.Drawing.Size(120, 38)
-        Me.btnBColorManu.TabIndex = 9
-        Me.btnBColorManu.Text = "背景色変更"
-        Me.btnBColorManu.UseVisualStyleBackColor = True
+        Me.btnBColorMenu.Location = New System.Drawing.Point(314, 177)
+        Me.btnBColorMenu.Name = "btnBColorMenu"
+        Me.btnBColorMenu.Size = New System.Drawing.Size(120, 38)
+        Me.btnBColorMenu.TabIndex = 9
+        Me.btnBColorMenu.Text = "背景色変更"
+        Me.btnBColorMenu.UseVisualStyleBackColor = True
         '
         'btnFColorMenu
         '
@@ -647,7 +647,7 @@ Partial Class formAdminSet
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents btnSampleMenu As System.Windows.Forms.Button
     Friend WithEvents btnSample02 As System.Windows.Forms.Button
-    Friend WithEvents btnBColorManu As System.Windows.Forms.Button
+    Friend WithEvents btnBColorMenu As System.Windows.Forms.Button
     Friend WithEvents btnFColorMenu As System.Windows.Forms.Button
     Friend WithEvents btnBColor02 As System.Windows.Forms.Button
     Friend WithEvents btnFColor02 As System.Windows.Forms.Button
@@ -658,7 +658,7 @@ Partial Class formAdminSet
     Friend WithEvents nudInterval As System.Windows.Forms.NumericUpDown
     Friend WithEvents groupSample As System.Windows.Forms.GroupBox
     Friend WithEvents btnFColor01 As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnTextSizeSample As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents tabExport As System.Windows.Forms.TabPage
     Friend WithEvents Label9 As System.Windows.Forms.Label

@@ -90,7 +90,7 @@ Public Class formAdminSet
     End Sub
 
     '文字サイズの調整サンプルを表示する
-    Private Sub openform_TextSizeSample(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub openform_TextSizeSample(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTextSizeSample.Click
         formTextSize_Admin.ShowDialog()
     End Sub
 
@@ -99,7 +99,7 @@ Public Class formAdminSet
     ''' button falls to Case Else and does nothing. Only the sample buttons change here; the file is
     ''' written in writeData.
     ''' </summary>
-    Private Sub btnFColor01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFColorMenu.Click, btnFColor01.Click, btnBColorManu.Click, btnBColor02.Click, btnBColor01.Click, btnFColor02.Click
+    Private Sub btnFColor01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFColorMenu.Click, btnFColor01.Click, btnBColorMenu.Click, btnBColor02.Click, btnBColor01.Click, btnFColor02.Click
         Dim nameString As String = CType(sender, Button).Name.ToString
         Dim selectSample As Button
 
@@ -122,7 +122,7 @@ Public Class formAdminSet
             Case "btnBColor02"
                 selectSample = btnSample02
                 fore_flag = False
-            Case "btnBColorManu"
+            Case "btnBColorMenu"
                 selectSample = btnSampleMenu
                 fore_flag = False
             Case Else

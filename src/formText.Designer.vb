@@ -52,7 +52,7 @@ Partial Class formText
         Me.toolbtnNew = New System.Windows.Forms.ToolStripButton()
         Me.toolbtnOpen = New System.Windows.Forms.ToolStripButton()
         Me.toolbtnSave = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.toolbtnOverWrite = New System.Windows.Forms.ToolStripButton()
         Me.menuInvisible = New System.Windows.Forms.MenuStrip()
         Me.ファイルToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.menuNew = New System.Windows.Forms.ToolStripMenuItem()
@@ -397,7 +397,7 @@ Partial Class formText
         '
         'toolMenu
         '
-        Me.toolMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.toolbtnNew, Me.toolbtnOpen, Me.toolbtnSave, Me.ToolStripButton1})
+        Me.toolMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.toolbtnNew, Me.toolbtnOpen, Me.toolbtnSave, Me.toolbtnOverWrite})
         Me.toolMenu.Location = New System.Drawing.Point(0, 0)
         Me.toolMenu.Name = "toolMenu"
         Me.toolMenu.Size = New System.Drawing.Size(551, 25)
@@ -428,13 +428,13 @@ Partial Class formText
         Me.toolbtnSave.Size = New System.Drawing.Size(110, 22)
         Me.toolbtnSave.Text = "名前をつけて保存"
         '
-        'ToolStripButton1
+        'toolbtnOverWrite
         '
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(82, 22)
-        Me.ToolStripButton1.Text = "上書き保存"
+        Me.toolbtnOverWrite.Image = CType(resources.GetObject("toolbtnOverWrite.Image"), System.Drawing.Image)
+        Me.toolbtnOverWrite.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.toolbtnOverWrite.Name = "toolbtnOverWrite"
+        Me.toolbtnOverWrite.Size = New System.Drawing.Size(82, 22)
+        Me.toolbtnOverWrite.Text = "上書き保存"
         '
         'menuInvisible
         '
@@ -565,7 +565,7 @@ Partial Class formText
     Friend WithEvents toolbtnNew As System.Windows.Forms.ToolStripButton
     Friend WithEvents toolbtnOpen As System.Windows.Forms.ToolStripButton
     Friend WithEvents toolbtnSave As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolbtnOverWrite As System.Windows.Forms.ToolStripButton
     Friend WithEvents menuInvisible As System.Windows.Forms.MenuStrip
     Friend WithEvents ファイルToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menuNew As System.Windows.Forms.ToolStripMenuItem

@@ -245,7 +245,7 @@ Public Class formText
         showSaveDialog()
     End Sub
 
-    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click, menuOverWrite.Click
+    Private Sub toolbtnOverWrite_Click(sender As Object, e As EventArgs) Handles toolbtnOverWrite.Click, menuOverWrite.Click
         If filePath <> Nothing Then
             saveToCSV()
         Else

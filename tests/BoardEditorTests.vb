@@ -39,14 +39,14 @@ Public Class BoardEditorTests
 
         Run(Sub()
                 Forms.formText.txb01.Text = "ちょっと"
-                Forms.formText.ToolStripButton1.PerformClick()
+                Forms.formText.toolbtnOverWrite.PerformClick()
             End Sub)
         Assert.StartsWith("おねがい,ちょっと,", File.ReadAllLines(edited)(4))
 
         ' A board file that cannot be written is reported, and the main screen keeps its board.
         Using locked As New FileStream(edited, FileMode.Open, FileAccess.Read, FileShare.None)
             Run(Sub() Forms.formText.txb01.Text = "だめ")
-            Post(Sub() Forms.formText.ToolStripButton1.PerformClick())
+            Post(Sub() Forms.formText.toolbtnOverWrite.PerformClick())
             Answer("ボタンデータ保存エラー", DialogResult.OK)
             WaitFor(Function() Window("ボタンデータ保存エラー") Is Nothing)
         End Using
@@ -64,7 +64,7 @@ Public Class BoardEditorTests
                 End With
             End Sub)
         ' Overwrite with no file yet asks for one; cancelled, nothing is saved or reloaded.
-        Post(Sub() Forms.formText.ToolStripButton1.PerformClick())
+        Post(Sub() Forms.formText.toolbtnOverWrite.PerformClick())
         WaitFor(Function() Window("Save As") IsNot Nothing)
         Run(Sub() Window("Save As").Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
         WaitFor(Function() Window("Save As") Is Nothing)

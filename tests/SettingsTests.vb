@@ -51,7 +51,7 @@ Public Class SettingsTests
         Assert.Equal(written, File.ReadAllText(userIni))
         Assert.True(Run(Function() Forms.formAdminSet.Visible))
 
-        Press(Function() Forms.formAdminSet.Button1)
+        Press(Function() Forms.formAdminSet.btnTextSizeSample)
         WaitFor(Function() Forms.formTextSize_Admin.Visible)
         CloseWith(Function() Forms.formTextSize_Admin.btn30)
         Assert.Equal(30D, Run(Function() Forms.formAdminSet.numFontSize.Value))
