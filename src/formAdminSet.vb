@@ -20,7 +20,7 @@ Public Class formAdminSet
 
         ' The font size is rounded to a whole number, so 10.5 becomes 10. It must be at least 1,
         ' or the Minimum makes the NumericUpDown throw.
-        numFontSize.Value = CInt(formMain.txbMain.Font.Size.ToString)
+        numFontSize.Value = CInt(formMain.txbMain.Font.Size)
         txbMenu.Text = formMain.btnMenu.Text
 
         ret = GetPrivateProfileString("Base", "autoMemo", "False", sString, sString.Capacity, userIni)
@@ -100,7 +100,7 @@ Public Class formAdminSet
     ''' written in writeData.
     ''' </summary>
     Private Sub btnFColor01_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFColorMenu.Click, btnFColor01.Click, btnBColorMenu.Click, btnBColor02.Click, btnBColor01.Click, btnFColor02.Click
-        Dim nameString As String = CType(sender, Button).Name.ToString
+        Dim nameString As String = CType(sender, Button).Name
         Dim selectSample As Button
 
         Dim fore_flag As Boolean
@@ -212,15 +212,15 @@ Public Class formAdminSet
             Exit Sub
         End If
 
-        textSize = numFontSize.Value.ToString
+        textSize = numFontSize.Value
 
         'フォントサイズを変更する
 
         Call AllsetFontSize()
 
-        autoDel = checkAutoDel.Checked.ToString
+        autoDel = checkAutoDel.Checked
 
-        autoReload = checkAutoReload.Checked.ToString
+        autoReload = checkAutoReload.Checked
 
         'INIの書き込み
 
@@ -252,7 +252,7 @@ Public Class formAdminSet
             ret = WritePrivateProfileString("Base", "autoReload", checkAutoReload.Checked.ToString, userIni)
 
             formMain.btnMenu.Text = txbMenu.Text
-            ret = WritePrivateProfileString("Base", "MenuText", txbMenu.Text.ToString, userIni)
+            ret = WritePrivateProfileString("Base", "MenuText", txbMenu.Text, userIni)
 
             ret = WritePrivateProfileString("Color", "1stFore", btnSample01.ForeColor.ToArgb.ToString, userIni)
             ret = WritePrivateProfileString("Color", "2ndFore", btnSample02.ForeColor.ToArgb.ToString, userIni)

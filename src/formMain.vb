@@ -1,8 +1,4 @@
 Imports System.IO
-Imports System.Threading
-Imports System.Drawing.Drawing2D
-Imports System.Runtime.InteropServices.Marshal
-Imports System.Runtime.InteropServices
 
 Public Class formMain
     '================================================================================
@@ -293,10 +289,10 @@ Public Class formMain
         pushSound()
 
         '押されたボタンの順番を取得
-        numClicked = Mid(CType(sender, Button).Name.ToString, 7, 2)
+        numClicked = Mid(CType(sender, Button).Name, 7, 2)
 
         'クリックされたボタンが空白かをチェック
-        If CType(sender, Button).Text.ToString = Nothing Then
+        If CType(sender, Button).Text = Nothing Then
             'なにもしない
         Else
             ' 開始時のメニュー選択か、あるいは
@@ -343,10 +339,8 @@ Public Class formMain
     'ボタン番号に対応した名称をボタンに割り当てる
     Private Sub btnNaming(ByVal numPushButton As Integer)
         Dim btnTextTemp(20, 20) As String
-        Dim ctlButton As Control
         Dim intStep As Integer
         Dim cntRows As Integer
-        Dim btnCurrent As Button
 
 
         '戻る処理に使うグローバル変数btnText配列を一時的な配列btnTextTempに格納
@@ -376,13 +370,12 @@ Public Class formMain
                 Next
 
                 'btnBackに関する処理
-                btnCurrent = btnBack
-                ' Back is disabled on the topic screen and re-enabled on every phrase screen.
-                btnCurrent.Enabled = False
-                btnCurrent.BackColor = Color.LightGray
-                btnCurrent.ForeColor = Color.Gray
-
-                btnCurrent = Nothing
+                With btnBack
+                    ' Back is disabled on the topic screen and re-enabled on every phrase screen.
+                    .Enabled = False
+                    .BackColor = Color.LightGray
+                    .ForeColor = Color.Gray
+                End With
 
             Catch ex As Exception
 
@@ -397,12 +390,11 @@ Public Class formMain
                 Next
 
                 'btnBackに関する処理
-                btnCurrent = btnBack
-                btnCurrent.Enabled = True
-                btnCurrent.BackColor = Color.LightPink
-                btnCurrent.ForeColor = Color.Black
-
-                btnCurrent = Nothing
+                With btnBack
+                    .Enabled = True
+                    .BackColor = Color.LightPink
+                    .ForeColor = Color.Black
+                End With
 
             Catch ex As Exception
 
@@ -578,7 +570,7 @@ Public Class formMain
             ' The splitter is saved as a percentage of the form height, for example 41 * 100 / 480
             ' = 8.541666…. The key is spelled SplittreDistance, and readers must use that
             ' spelling.
-            RetVal = WritePrivateProfileString("Base", "SplittreDistance", ((containerMain.SplitterDistance * 100) / CInt(Me.Height.ToString)), userIni)
+            RetVal = WritePrivateProfileString("Base", "SplittreDistance", ((containerMain.SplitterDistance * 100) / Me.Height), userIni)
             RetVal = WritePrivateProfileString("Base", "FontSize", textSize, userIni)
 
         Catch ex As Exception

@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Media
-Imports System.Text
 
 Public Class formMemo
     Public Sub New()
@@ -123,13 +121,11 @@ Public Class formMemo
         End If
         Dim CUT As Integer
         Dim remData As String = lstMemo.SelectedItem.ToString
-        CUT = lstMemo.SelectedItem.ToString.IndexOf(" ,")
+        CUT = remData.IndexOf(" ,")
         If CUT < 0 Then CUT = remData.Length
         ' Only the text before the first " ," is spoken; the rest of the log line is not read.
         Dim tempstr As String = remData.Substring(0, CUT)
 
-        Dim tempTxt As String = Path.Combine(apppath, "temp.txt")
-
-        Call CallSoftalk(tempTxt, "/V:" & volume & "/S:" & speed & "/T:" & voice & "/W:" & tempstr)
+        Call CallSoftalk(Path.Combine(apppath, "temp.txt"), "/V:" & volume & "/S:" & speed & "/T:" & voice & "/W:" & tempstr)
     End Sub
 End Class

@@ -179,7 +179,7 @@ Public Class formText
 
     Private Sub lstMenuText_Click(sender As Object, e As EventArgs) Handles lstMenuText.Click
         ' List index 0 is the top menu and index y is textTemp row y, as makeList builds it.
-        Dim selIndex As Integer = CInt(lstMenuText.SelectedIndex.ToString)
+        Dim selIndex As Integer = lstMenuText.SelectedIndex
         If selIndex < 0 Then Exit Sub
         ' This must run before setTextToBox, because saveToDim writes to nowIndex and setTextToBox
         ' replaces it.

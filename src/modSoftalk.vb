@@ -22,7 +22,7 @@ Module modSoftalk
         Dim fileName As String = IO.Path.Combine(apppath, "push.wav")
         If IO.File.Exists(fileName) = True Then
             ' Playback runs in the background, so this call returns at once.
-            My.Computer.Audio.Play(IO.Path.Combine(apppath, "push.wav"))
+            My.Computer.Audio.Play(fileName)
         Else
             Exit Sub
         End If
