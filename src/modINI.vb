@@ -7,16 +7,16 @@ Module modINI
     ''' exist, user\default.ini is loaded instead.
     ''' </summary>
     Public Sub readIni()
-        Dim tstr As New StringBuilder()
+        Dim lastFile As New StringBuilder()
         ' Values longer than 255 characters come back cut off at this capacity.
-        tstr.Capacity = 256
+        lastFile.Capacity = 256
 
-        Dim rcd As Integer = GetPrivateProfileString("Base", "lastFile", Path.Combine(dirUser, "default.ini"), tstr, tstr.Capacity, Path.Combine(apppath, "digimoji.ini"))
+        GetPrivateProfileString("Base", "lastFile", Path.Combine(dirUser, "default.ini"), lastFile, lastFile.Capacity, Path.Combine(apppath, "digimoji.ini"))
 
-        If IO.File.Exists(tstr.ToString()) = False Then
+        If IO.File.Exists(lastFile.ToString()) = False Then
             Call readUserIni(Path.Combine(dirUser, "default.ini"))
         Else
-            Call readUserIni(tstr.ToString())
+            Call readUserIni(lastFile.ToString())
         End If
     End Sub
 
@@ -38,10 +38,10 @@ Module modINI
                 ' Path.Combine returns the second part unchanged when it is an absolute path, so
                 ' the full-path default survives the combine below.
                 Dim rcd As Integer = GetPrivateProfileString("Base", "Name", Path.Combine(dirData, "default.csv"), temp_str, temp_str.Capacity, userIni)
-                Dim tstr As String = Path.Combine(dirData, temp_str.ToString())
+                Dim csvPath As String = Path.Combine(dirData, temp_str.ToString())
 
-                If IO.File.Exists(tstr) = True Then
-                    .readCSV(tstr)
+                If IO.File.Exists(csvPath) = True Then
+                    .readCSV(csvPath)
                 Else
                     MessageBox.Show("ボタンデータを読み込んで下さい", _
                                     "ボタンデータが見つかりません", _
@@ -84,7 +84,7 @@ Module modINI
                 End If
 
                 .Text = "でじもじ " & String.Format("ver {0}", My.Application.Info.Version.ToString()) & _
-                        "【ユーザ名:" & Path.GetFileName(userIni) & " / ボタン名:" & Path.GetFileName(tstr) & "】"
+                        "【ユーザ名:" & Path.GetFileName(userIni) & " / ボタン名:" & Path.GetFileName(csvPath) & "】"
 
                 ' The full path is stored, so readIni finds a user file in any folder.
                 rcd = WritePrivateProfileString("Base", "lastFile", userIni, Path.Combine(apppath, "digimoji.ini"))
@@ -122,9 +122,7 @@ Module modINI
                 .Filter = "ユーザーファイル(*.ini)|*.ini"
                 .DefaultExt = "ini"
                 If .ShowDialog() = DialogResult.OK Then
-                    Dim source As String = userIni
-                    Dim dest As String = .FileName
-                    IO.File.Copy(source, dest, True)
+                    IO.File.Copy(userIni, .FileName, True)
                     userIni = .FileName
                 Else
                     Exit Sub
@@ -143,6 +141,6 @@ Module modINI
     ''' Writes into whichever file userIni names at the time of the call.
     ''' </summary>
     Public Sub writeIni_CSVName(ByVal fileName As String)
-        Dim rcd As Integer = WritePrivateProfileString("Base", "Name", fileName, userIni)
+        WritePrivateProfileString("Base", "Name", fileName, userIni)
     End Sub
 End Module
