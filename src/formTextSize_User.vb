@@ -9,7 +9,7 @@ Public Class formTextSize_User
     End Sub
 
     ''' <summary>
-    ''' Any other sender gets 12, so btnSmall needs no test.
+    ''' Any other sender, btnSmall among them, gets 12.
     ''' </summary>
     Private Sub btnFontSize(sender As System.Object, e As System.EventArgs) Handles btnSmall.Click, btnLarge.Click, btnMiddle.Click
         If sender Is btnLarge Then
