@@ -194,8 +194,8 @@ Public Class formMain
         Dim cnt As Integer
 
         '配列初期化
-        For cntRows = 1 To 20
-            For cnt = 0 To 20
+        For cntRows = 1 To NumButton
+            For cnt = 0 To NumButton
                 btnText(cntRows, cnt) = ""
             Next
         Next
@@ -207,7 +207,7 @@ Public Class formMain
             cntRows = 1
             Do
                 If sdr.EndOfStream = True Then
-                    For cnt = 0 To 20
+                    For cnt = 0 To NumButton
                         btnText(cntRows, cnt) = ""
                     Next
                 Else
@@ -216,7 +216,7 @@ Public Class formMain
                     ' Split has no quoting, so a comma inside a phrase starts a new column. For
                     ' example, "Food,rice,bread" gives (r,0)="Food", (r,1)="rice", (r,2)="bread",
                     ' and the rest are "".
-                    For cntCols = 0 To 20
+                    For cntCols = 0 To NumButton
                         If cntCols > line.Length - 1 Then
                             btnText(cntRows, cntCols) = ""
                         Else
@@ -225,12 +225,12 @@ Public Class formMain
                     Next
                 End If
                 cntRows += 1
-            Loop Until cntRows > 20
+            Loop Until cntRows > NumButton
 
             sdr.Close()
 
             'csvに領域の全長を格納しておく場所
-            If btnText(20, 20) = Nothing Then btnText(20, 20) = ""
+            If btnText(NumButton, NumButton) = Nothing Then btnText(NumButton, NumButton) = ""
 
             Call btnNaming(0)
 
@@ -338,14 +338,14 @@ Public Class formMain
     '================================================================================
     'ボタン番号に対応した名称をボタンに割り当てる
     Private Sub btnNaming(ByVal numPushButton As Integer)
-        Dim btnTextTemp(20, 20) As String
+        Dim btnTextTemp(NumButton, NumButton) As String
         Dim intStep As Integer
         Dim cntRows As Integer
 
 
         '戻る処理に使うグローバル変数btnText配列を一時的な配列btnTextTempに格納
-        For intStep = 1 To 20
-            For cntRows = 0 To 20
+        For intStep = 1 To NumButton
+            For cntRows = 0 To NumButton
                 'ボタン設定の一時保存がなぜか改行でうまくいかないため
                 '改行を「\e」に変換して一時データに保存
                 If btnText(intStep, cntRows) = "" Then
@@ -363,7 +363,7 @@ Public Class formMain
             Try
                 ' Controls are looked up as "Button01".."Button20", so the names must keep the
                 ' two-digit format.
-                For intStep = 1 To 20
+                For intStep = 1 To NumButton
                     'tableMainコントロールの中にButtonXXコントロールが
                     '全てかったらsetTextを実行する
                     tableMain.Controls("Button" & intStep.ToString("00")).Text = btnTextTemp(intStep, 0)
@@ -383,7 +383,7 @@ Public Class formMain
         Else
             'ボタンに名前を付ける
             Try
-                For intStep = 1 To 20
+                For intStep = 1 To NumButton
                     'tableMainコントロールの中にButtonXXコントロールが
                     '全てかったらsetTextを実行する
                     tableMain.Controls("Button" & intStep.ToString("00")).Text = btnTextTemp(numPushButton, intStep)

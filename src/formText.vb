@@ -10,7 +10,7 @@ Public Class formText
     ''' <summary>
     ''' textTemp(行, 列)
     ''' </summary>
-    Dim textTemp(20, 20) As String
+    Dim textTemp(NumButton, NumButton) As String
 
     ''' <summary>
     ''' 0 while the top menu is shown in the boxes, or 1 to 20 for the row being edited. saveToDim
@@ -62,7 +62,7 @@ Public Class formText
         With lstMenuText
             .Items.Clear()
             .Items.Add("トップメニュー")
-            For x As Integer = 1 To 20
+            For x As Integer = 1 To NumButton
                 .Items.Add(textTemp(x, 0))
             Next
         End With
@@ -76,8 +76,8 @@ Public Class formText
         filePath = filename
 
         'はじめに配列を埋める
-        For y As Integer = 1 To 20
-            For x As Integer = 0 To 20
+        For y As Integer = 1 To NumButton
+            For x As Integer = 0 To NumButton
                 textTemp(y, x) = ""
             Next
         Next
@@ -91,16 +91,16 @@ Public Class formText
             Try
                 Dim sr As New IO.StreamReader(filename, System.Text.Encoding.Default)
 
-                For y As Integer = 1 To 20
+                For y As Integer = 1 To NumButton
                     If sr.EndOfStream Then
-                        For x As Integer = 0 To 20
+                        For x As Integer = 0 To NumButton
                             textTemp(y, x) = ""
                         Next
                     Else
                         ' Fields are split on every comma with no quoting. Missing fields become
                         ' blank, and fields past the 21st are ignored.
                         Dim textSplit() As String = Split(sr.ReadLine(), ",")
-                        For x As Integer = 0 To 20
+                        For x As Integer = 0 To NumButton
                             If x > textSplit.Length - 1 Then
                                 textTemp(y, x) = ""
                             Else
@@ -275,15 +275,15 @@ Public Class formText
     Private Sub saveToCSV()
         saveToDim()
         Dim output As String = Nothing
-        Dim lineText(20) As String
+        Dim lineText(NumButton) As String
 
-        For y As Integer = 1 To 20
-            For x = 0 To 19
+        For y As Integer = 1 To NumButton
+            For x = 0 To NumButton - 1
                 ' Each line holds 21 fields: the top label and then 20 entries. For example,
                 ' "Food,rice,bread,...,tea" is followed by a CRLF, for 20 lines in all.
                 lineText(y) += textTemp(y, x) & ","
             Next
-            lineText(y) += textTemp(y, 20)
+            lineText(y) += textTemp(y, NumButton)
 
             output += lineText(y) + vbCrLf
         Next
